@@ -24,6 +24,7 @@ Public Class frmMain
             Case 1
                 mnuCenter.Checked = False
                 mnuSave.Checked = True
+                Me.StartPosition = FormStartPosition.Manual
                 Me.Location = New Point(My.Settings.locationX, My.Settings.locationY)
         End Select
 
