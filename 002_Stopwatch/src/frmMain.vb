@@ -70,7 +70,7 @@ Public Class frmMain
                 mnuStart.Enabled = True
                 mnuReset.Enabled = True
 
-                icoNotify.Text = txtLabel.Text & " " & lblDisplay.Text & " (Paused)"
+                icoNotify.Text = TrayText(" " & lblDisplay.Text & " (Paused)")
         End Select
     End Sub
 
@@ -96,7 +96,7 @@ Public Class frmMain
         End Select
         lblDisplay.Text = iDay.ToString.PadLeft(2, "0") & ":" & iHr.ToString.PadLeft(2, "0") & ":" _
             & iMin.ToString.PadLeft(2, "0") & ":" & iSec.ToString.PadLeft(2, "0")
-        icoNotify.Text = txtLabel.Text & " (Stopped)"
+        icoNotify.Text = TrayText(" (Stopped)")
     End Sub
 
     ''' <summary>
@@ -129,11 +129,11 @@ Public Class frmMain
         ' An all-zero display reads as stopped, so the tooltip shows the label rather than a zero
         ' time.
         If lblDisplay.Text = "00:00:00:00" Then
-            icoNotify.Text = txtLabel.Text & " (Stopped)"
+            icoNotify.Text = TrayText(" (Stopped)")
         Else
             ' NotifyIcon rejects tooltip text over 63 characters, so the label plus the time has
             ' to fit within that.
-            icoNotify.Text = txtLabel.Text & " (" & lblDisplay.Text & ")"
+            icoNotify.Text = TrayText(" (" & lblDisplay.Text & ")")
         End If
     End Sub
 
@@ -245,8 +245,16 @@ Public Class frmMain
     ''' </summary>
     Private Sub txtLabel_TextChanged(sender As Object, e As EventArgs) Handles txtLabel.TextChanged
         Me.Text = txtLabel.Text
-        icoNotify.Text = txtLabel.Text
+        icoNotify.Text = TrayText("")
     End Sub
+
+    ''' <summary>
+    ''' NotifyIcon rejects tooltip text over 63 characters, so the label is cut short to leave room
+    ''' for the given suffix.
+    ''' </summary>
+    Private Function TrayText(ByVal suffix As String) As String
+        Return Strings.Left(txtLabel.Text, 63 - suffix.Length) & suffix
+    End Function
 
     Private Sub HelpMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click
         Dim Url As String = "http://help.example/documentation"

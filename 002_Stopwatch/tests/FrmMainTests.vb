@@ -100,6 +100,21 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
+    Public Sub Label_TooLongForTheTooltip_IsCutShortThereToKeepTheTime()
+        Dim label = New String("x"c, 70)
+        frm.txtLabel.Text = label
+        Assert.Equal(label, frm.Text)
+        Assert.Equal(label.Substring(0, 63), frm.icoNotify.Text)
+        frm.btnPlayPause.PerformClick()
+        Tick()
+        Assert.Equal(label.Substring(0, 49) & " (00:00:00:01)", frm.icoNotify.Text)
+        frm.btnPlayPause.PerformClick()
+        Assert.Equal(label.Substring(0, 42) & " 00:00:00:01 (Paused)", frm.icoNotify.Text)
+        frm.btnReset.PerformClick()
+        Assert.Equal(label.Substring(0, 53) & " (Stopped)", frm.icoNotify.Text)
+    End Sub
+
+    <Fact>
     Public Sub PositionMenu_AlwaysCenterAndAlwaysSaveExcludeEachOther()
         frm.mnuSave.PerformClick()
         Assert.Equal({True, False}, {frm.mnuSave.Checked, frm.mnuCenter.Checked})
