@@ -189,12 +189,14 @@ Public Class frmMain
                 mnuCenter.Checked = True
                 mnuSave.Checked = False
                 Me.StartPosition = FormStartPosition.CenterScreen
-            ' The current location is stored only in "save" mode, for the next load to restore.
+            ' The window's location is stored only in "save" mode, for the next load to restore.
             Case 1
                 mnuCenter.Checked = False
                 mnuSave.Checked = True
-                My.Settings.locationX = Location.X
-                My.Settings.locationY = Location.Y
+                ' A minimized or maximized window's Location is not where it stands when restored.
+                Dim restored = If(WindowState = FormWindowState.Normal, Location, RestoreBounds.Location)
+                My.Settings.locationX = restored.X
+                My.Settings.locationY = restored.Y
         End Select
     End Sub
 
