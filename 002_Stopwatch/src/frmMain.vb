@@ -46,6 +46,7 @@ Public Class frmMain
 
                 Timer.Start()
 
+                btnReset.Enabled = False
                 btnPlayPause.Image = My.Resources.PauseHS
                 mnuPause.Enabled = True
                 mnuStart.Enabled = False
