@@ -56,10 +56,10 @@ namespace Stopwatch.Net
             else
             {
                 this.AppImage.Source = this.play;
-                // No tick runs after this, so the label keeps the last tick's value, which may
-                // trail the stopped time slightly.
+                // No tick runs after this, so the label is refreshed once with the stopped time.
                 this.dispatcher.Stop();
                 this.stopwatch.Stop();
+                this.Process(this, EventArgs.Empty);
             }
         }
     }
