@@ -1,6 +1,5 @@
 Imports System.Windows.Forms
 Imports System.Diagnostics
-Imports System.Security.Principal
 
 Public Class frmAbout
 
@@ -10,10 +9,9 @@ Public Class frmAbout
 
     Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim identity As WindowsIdentity = WindowsIdentity.GetCurrent
-        lblVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString)
+        lblVersion.Text = String.Format("Version {0}", My.Application.Info.Version)
 
-        lblCopyright.Text = "Registered to " & My.User.Name.ToString
+        lblCopyright.Text = "Registered to " & My.User.Name
         lblCompany.Text = My.Application.Info.CompanyName
     End Sub
 
