@@ -208,7 +208,6 @@ Public Class frmMain
     Private Sub mnuSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSave.Click
         ' This keeps mnuSave and mnuCenter mutually exclusive and mirrors the choice into
         ' savedPosition.
-        Dim bolSave = True
         Dim bolChecked = mnuSave.Checked
 
         If bolChecked = False Then
@@ -216,7 +215,7 @@ Public Class frmMain
             mnuCenter.Checked = False
             My.Settings.savedPosition = 1
 
-        ElseIf bolChecked = bolSave Then
+        ElseIf bolChecked = True Then
             mnuSave.Checked = False
             mnuCenter.Checked = True
             My.Settings.savedPosition = 0
@@ -226,7 +225,6 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuCenter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCenter.Click
-        Dim bolSave = True
         Dim bolChecked = mnuCenter.Checked
 
         If bolChecked = False Then
@@ -234,7 +232,7 @@ Public Class frmMain
             mnuCenter.Checked = True
             My.Settings.savedPosition = 0
 
-        ElseIf bolChecked = bolSave Then
+        ElseIf bolChecked = True Then
             mnuCenter.Checked = False
             mnuSave.Checked = True
             My.Settings.savedPosition = 1
@@ -260,7 +258,6 @@ Public Class frmMain
     End Function
 
     Private Sub HelpMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click
-        Dim Url As String = "http://help.example/documentation"
-        System.Diagnostics.Process.Start(Url)
+        System.Diagnostics.Process.Start("http://help.example/documentation")
     End Sub
 End Class
