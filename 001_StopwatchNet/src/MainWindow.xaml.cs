@@ -13,7 +13,7 @@ namespace Stopwatch.Net
     /// </summary>
     public partial class MainWindow : Window
     {
-        private DispatcherTimer dispatcher = new DispatcherTimer();
+        private DispatcherTimer timer = new DispatcherTimer();
         private System.Diagnostics.Stopwatch stopwatch = new System.Diagnostics.Stopwatch();
         private BitmapImage stop = new BitmapImage(new Uri("pack://application:,,,/Stopwatch.Net;component/Images/Stop.png" ));
         private BitmapImage play = new BitmapImage(new Uri("pack://application:,,,/Stopwatch.Net;component/Images/Play.png"));
@@ -22,8 +22,8 @@ namespace Stopwatch.Net
         {
             InitializeComponent();
  
-            dispatcher.Tick += Process;
-            dispatcher.Interval = TimeSpan.FromMilliseconds(10);
+            timer.Tick += Process;
+            timer.Interval = TimeSpan.FromMilliseconds(10);
 
             // Places the window 10 pixels from the right edge and 50 from the bottom of the
             // primary screen.
@@ -51,13 +51,13 @@ namespace Stopwatch.Net
                 // run.
                 this.stopwatch.Reset();
                 this.stopwatch.Start();
-                this.dispatcher.Start();
+                this.timer.Start();
             }
             else
             {
                 this.AppImage.Source = this.play;
                 // No tick runs after this, so the label is refreshed once with the stopped time.
-                this.dispatcher.Stop();
+                this.timer.Stop();
                 this.stopwatch.Stop();
                 this.Process(this, EventArgs.Empty);
             }
